@@ -5,7 +5,7 @@ Public Class PlayerControlsTests
 
     Private ReadOnly Host As New Form
     Private WithEvents Player As New MG_PlayerControls
-    Private Ticks As New List(Of Integer)
+    Private ReadOnly Ticks As New List(Of Integer)
 
     Public Sub New()
         Host.Controls.Add(Player)
@@ -30,21 +30,24 @@ Public Class PlayerControlsTests
         Return Ticks.Count > 0
     End Function
 
-    <Fact>
-    Public Sub PlayTicksWithStepCentredOnTheSlider()
+    ' Plays at speed 15 (10 ms steps) until the first tick.
+    Private Sub PlayUntilTick()
         Player.Speed = 15
         Player.btnPlay.PerformClick()
-        Assert.True(Player.Playing)
         Assert.True(WaitForTick(3))
+    End Sub
+
+    <Fact>
+    Public Sub PlayTicksWithStepCentredOnTheSlider()
+        PlayUntilTick()
+        Assert.True(Player.Playing)
         Assert.Equal(15 - Player.tbSpeed.Maximum \ 2, Ticks(0))
     End Sub
 
     <Fact>
     Public Sub StopButtonEndsPlayAndClearsLastTool()
-        Player.Speed = 15
         Player.LastTool = 7
-        Player.btnPlay.PerformClick()
-        Assert.True(WaitForTick(3))
+        PlayUntilTick()
         Player.btnStop.PerformClick()
         Assert.False(Player.Playing)
         Assert.Equal(-1.0F, Player.LastTool)
@@ -72,10 +75,8 @@ Public Class PlayerControlsTests
 
     <Fact>
     Public Sub StopPlayEndsPlayAndKeepsLastTool()
-        Player.Speed = 15
         Player.LastTool = 7
-        Player.btnPlay.PerformClick()
-        Assert.True(WaitForTick(3))
+        PlayUntilTick()
         Player.StopPlay()
         Assert.False(Player.Playing)
         Assert.Equal(7.0F, Player.LastTool)
