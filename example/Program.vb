@@ -3,8 +3,8 @@ Module Program
     Private WithEvents Player As MG_PlayerControls
 
     Sub Main()
-        Dim frm As New Form With {.Text = "PlayerControls example", .ClientSize = New Drawing.Size(711, 30)}
         Player = New MG_PlayerControls With {.Dock = DockStyle.Fill}
+        Dim frm As New Form With {.Text = "PlayerControls example", .ClientSize = Player.Size}
         frm.Controls.Add(Player)
         Application.Run(frm)
     End Sub
